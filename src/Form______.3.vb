@@ -1,0 +1,58 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class Form基本処方選択
+    Inherits System.Windows.Forms.Form
+    Public 選択された生薬 As String
+
+    Private Sub 生薬データの言葉に修飾語がついているときの読み替え(ByRef 構成生薬 As String)
+    End Sub
+
+    ''' <summary>
+    ''' Reduces a herb name to its base: text before the first "･" or "・", then before the first
+    ''' bracket. A half-width "(" is cut first, even when a full-width one comes earlier. Example:
+    ''' "甘草・炙(蜜)" gives "甘草"; a name with no marks is returned unchanged.
+    ''' </summary>
+    Private Sub 生薬選択(ByRef 生薬の名前漢字 As String, ByRef 選択された生薬 As String)
+        '「･」「・」の前までを生薬名とする
+        If InStr(生薬の名前漢字, "･") = 0 And InStr(生薬の名前漢字, "・") = 0 Then
+            選択された生薬 = 生薬の名前漢字
+        ElseIf InStr(生薬の名前漢字, "･") = 0 Then
+            選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "・") - 1)
+        ElseIf InStr(生薬の名前漢字, "・") = 0 Then
+            選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "･") - 1)
+        ElseIf InStr(生薬の名前漢字, "･") > 0 And InStr(生薬の名前漢字, "・") > 0 Then
+            ' With both separators present, cut at whichever comes first.
+            If InStr(生薬の名前漢字, "･") > InStr(生薬の名前漢字, "・") Then
+                選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "・") - 1)
+            Else
+                選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "･") - 1)
+            End If
+        End If
+
+        '括弧の前までを生薬名とする
+        If InStr(選択された生薬, "(") = 0 And InStr(選択された生薬, "（") = 0 Then
+        ElseIf InStr(選択された生薬, "(") > 0 Then
+            選択された生薬 = Strings.Left(選択された生薬, InStr(選択された生薬, "(") - 1)
+        ElseIf InStr(選択された生薬, "（") > 0 Then
+            選択された生薬 = Strings.Left(選択された生薬, InStr(選択された生薬, "（") - 1)
+        End If
+    End Sub
+
+    Private Sub Command処方の内容の量を決めながら転記_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command処方の内容の量を決めながら転記.Click
+        '（修正）　2005.10.05.
+        '①表紙にデータを転記したときに縮小のフルサイズに直し、
+        clone表紙_漢方処方加減.Size = New System.Drawing.Size(1137, 669)
+        Dim boo加減 As String
+        boo加減 = "with_gram"    '無条件に、加減するコマンドの処方配列を分解 
+
+        '変更：表紙にテキストボックスが追加されたため。2005.10.12
+        clone表紙_漢方処方加減.TextBox未分析の構成生薬.Text = ""
+        方剤構成の分解(Text選択方剤構成内容.Text, boo加減)
+
+        ' Commit any cell still in edit mode so both grids hold final values.
+        clone表紙_漢方処方加減.DataGridView薬価未収載薬品.EndEdit()
+        clone表紙_漢方処方加減.DataGridView薬価収載薬品.EndEdit()
+
+    End Sub
+End Class
