@@ -6,37 +6,8 @@ Partial Public Class Form基本処方選択
     Public 選択された生薬 As String
 
     Private Sub 生薬データの言葉に修飾語がついているときの読み替え(ByRef 構成生薬 As String)
-    End Sub
-
-    ''' <summary>
-    ''' Reduces a herb name to its base: text before the first "･" or "・", then before the first
-    ''' bracket. A half-width "(" is cut first, even when a full-width one comes earlier. Example:
-    ''' "甘草・炙(蜜)" gives "甘草"; a name with no marks is returned unchanged.
-    ''' </summary>
-    Private Sub 生薬選択(ByRef 生薬の名前漢字 As String, ByRef 選択された生薬 As String)
-        '「･」「・」の前までを生薬名とする
-        If InStr(生薬の名前漢字, "･") = 0 And InStr(生薬の名前漢字, "・") = 0 Then
-            選択された生薬 = 生薬の名前漢字
-        ElseIf InStr(生薬の名前漢字, "･") = 0 Then
-            選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "・") - 1)
-        ElseIf InStr(生薬の名前漢字, "・") = 0 Then
-            選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "･") - 1)
-        ElseIf InStr(生薬の名前漢字, "･") > 0 And InStr(生薬の名前漢字, "・") > 0 Then
-            ' With both separators present, cut at whichever comes first.
-            If InStr(生薬の名前漢字, "･") > InStr(生薬の名前漢字, "・") Then
-                選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "・") - 1)
-            Else
-                選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "･") - 1)
-            End If
-        End If
-
-        '括弧の前までを生薬名とする
-        If InStr(選択された生薬, "(") = 0 And InStr(選択された生薬, "（") = 0 Then
-        ElseIf InStr(選択された生薬, "(") > 0 Then
-            選択された生薬 = Strings.Left(選択された生薬, InStr(選択された生薬, "(") - 1)
-        ElseIf InStr(選択された生薬, "（") > 0 Then
-            選択された生薬 = Strings.Left(選択された生薬, InStr(選択された生薬, "（") - 1)
-        End If
+        生薬選択(構成生薬, 選択された生薬)
+        構成生薬 = 選択された生薬
     End Sub
 
     Private Sub Command処方の内容の量を決めながら転記_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command処方の内容の量を決めながら転記.Click

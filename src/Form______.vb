@@ -101,7 +101,7 @@ Partial Public Class Form基本処方選択
     Private ひらがな選択Buttons As Button()
 
     'データベース関係を定義
-    Public cn As OleDbConnection    'データベース
+    Public cn As New OleDbConnection    'データベース
     Public command As OleDbCommand  'レコード操作
     Public reader As OleDbDataReader    'レコードの読込み
 
@@ -266,7 +266,7 @@ Partial Public Class Form基本処方選択
 
         DataGridView方剤候補リスト.Rows.Clear()
 
-        ' cn must already exist. The connection string is set again on every search, before Open.
+        ' The connection string is set again on every search, before Open.
         cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\生薬dbVer3.MDB" & "';"
 
         cn.Open()
@@ -324,7 +324,7 @@ Partial Public Class Form基本処方選択
         cn.Dispose()
     End Sub
 
-    Private Sub Button検索文字キャンセル_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button検索文字キャンセル_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button検索文字キャンセル.Click
         ' Clearing the prefix empties the list but leaves the cancel button where it was last
         ' placed.
         DataGridView方剤候補リスト.Rows.Clear()

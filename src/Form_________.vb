@@ -165,7 +165,10 @@ Public Class Form方剤構成の生薬選択
 
     End Sub
     Private Sub データ消去()
-
+        TextBox構成生薬.Text = ""
+        TextBox生薬ひらがな検索.Text = ""
+        TextBox生薬漢字検索.Text = ""
+        ListBox候補生薬.Items.Clear()
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TabControl1.SelectedIndexChanged

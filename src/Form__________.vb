@@ -112,12 +112,16 @@ Public Class Form生薬の名前で薬を選択
 
         Dim i As Integer
         i = 0
-        command.CommandText = "SELECT  漢字名前 FROM 生薬マスタ WHERE 漢字名前 LIKE ?"
+        command.CommandText = "SELECT  漢字名前, 生薬マスタNo FROM 生薬マスタ WHERE 漢字名前 LIKE ?"
         command.Parameters.AddWithValue("@漢字名前", "%" & TextBox生薬漢字検索.Text & "%")
 
         reader = command.ExecuteReader()
         While (reader.Read())
 
+            DataGridView候補生薬.RowCount = DataGridView候補生薬.RowCount + 1
+            DataGridView候補生薬.Item(0, i).Value = reader("漢字名前")
+            DataGridView候補生薬.Item(1, i).Value = reader("生薬マスタNo")
+            i = i + 1
         End While
 
         cn.Close()

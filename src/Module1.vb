@@ -1,0 +1,290 @@
+Imports System.Data.OleDb
+
+''' <summary>
+''' フォーム間で共有する変数と手続き。
+''' </summary>
+Module Module1
+
+    'データベース（生薬dbVer3.MDB）のあるフォルダ＝part.exeのあるフォルダ
+    Public FilePath As String = My.Application.Info.DirectoryPath
+
+    'データベース関係を定義（Form類似処方リストが使う）
+    Public cn As New OleDbConnection    'データベース
+    Public command As OleDbCommand  'レコード操作
+    Public reader As OleDbDataReader    'レコードの読込み
+
+    '各フォームの参照
+    Public clone表紙_漢方処方加減 As 表紙_漢方処方加減
+    Public clone基本処方選択 As Form基本処方選択
+    Public clone方剤登録_修正 As Form方剤登録_修正
+    Public clone方剤構成の生薬選択 As Form方剤構成の生薬選択
+    Public clone生薬の名前で薬を選択 As Form生薬の名前で薬を選択
+    Public clone症状で構成生薬を選択 As Form症状で構成生薬を選択
+    Public clone処方箋印刷の設定 As Form処方箋印刷の設定
+
+    '処方箋の各行（Form市販処方箋への印刷画面が0から59まで読む）
+    Public 処方箋記入各行内容(59) As String
+
+    ''' <summary>
+    ''' DBNullまたはNothingのフィールドを""として、フィールドの文字列を返す。
+    ''' </summary>
+    Public Function GF(ByVal フィールド As Object) As String
+        If IsDBNull(フィールド) OrElse フィールド Is Nothing Then
+            Return ""
+        End If
+        Return CStr(フィールド)
+    End Function
+
+    ''' <summary>
+    ''' 生薬マスタNoが表紙の薬価収載薬品か薬価未収載薬品の7列目（ID）にあれば、重複投薬を"有"にして知らせる。
+    ''' </summary>
+    Public Sub 重複投薬チェック(ByVal 生薬マスタNo As Integer, ByRef 重複投薬 As String)
+        For Each 処方 As DataGridView In {clone表紙_漢方処方加減.DataGridView薬価収載薬品, clone表紙_漢方処方加減.DataGridView薬価未収載薬品}
+            For 行 As Integer = 0 To 処方.RowCount - 2
+                If Val(GF(処方(6, 行).Value)) = 生薬マスタNo Then
+                    重複投薬 = "有"
+                    MsgBox(処方(0, 行).Value & " は既に処方されています。")
+                    Exit Sub
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 一覧で選んだ生薬の生薬マスタを読み、Form投与量選択で量を決める。
+    ''' </summary>
+    Public Sub DataGridで選んだ生薬の量を決める(ByVal 生薬マスタNo As Integer)
+        Dim 先頭の生薬名 As String = ""
+
+        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & FilePath & "\生薬dbVer3.MDB';"
+        cn.Open()
+        command = cn.CreateCommand()
+        command.CommandText = "SELECT 生薬マスタNo, 漢字名前, 保険名前, 処方箋選択名1, 味, 寒熱, 帰経, 量, 煎じ薬最低量, 煎じ薬最高量, 研末薬最低量, 研末薬最高量, 効能インデックス, 症候インデックス, 効能と応用, 臨床使用の要点, 参考, 注意  FROM 生薬マスタ  WHERE 生薬マスタNo = ?"
+        command.Parameters.AddWithValue("@生薬マスタNo", 生薬マスタNo)
+        reader = command.ExecuteReader()
+
+        If reader.Read() Then
+            Using 選択薬剤名 As New Form投与量選択()
+                選択薬剤名.Label稀少マーク.Visible = (GF(reader("保険名前")) = "稀少")
+                If GF(reader("保険名前")) = "" Or GF(reader("保険名前")) = "稀少" Then
+                    選択薬剤名.Label薬価収載の有無.Text = "薬価未収載"
+                Else
+                    選択薬剤名.Label薬価収載の有無.Text = "薬価収載"
+                End If
+                投与量選択画面への生薬データ表示(選択薬剤名, reader)
+
+                生薬選択(GF(reader("漢字名前")), 先頭の生薬名)
+                選択薬剤名.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 先頭の生薬名
+
+                選択薬剤名.ShowDialog()
+            End Using
+        End If
+
+        cn.Close()
+        command.Dispose()
+        cn.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' 生薬マスタの行から、Form投与量選択の表示と煎薬・研末の量のリストを作る。
+    ''' </summary>
+    Public Sub 投与量選択画面への生薬データ表示(ByVal 選択薬剤名 As Form投与量選択, ByVal reader As OleDbDataReader)
+        Dim i As Single '煎じ薬・服用量
+
+            選択薬剤名.LabelID.Text = reader("生薬マスタNo")
+            選択薬剤名.TextBox薬剤名.Text = reader("漢字名前")
+
+            選択薬剤名.Label処方箋名称.Text = reader("処方箋選択名1")
+            選択薬剤名.Label味.Text = reader("味")
+            選択薬剤名.Label寒熱.Text = reader("寒熱")
+            選択薬剤名.Label経絡.Text = reader("帰経")
+            選択薬剤名.TextBox量.Text = reader("量")
+
+            選択薬剤名.ListBox煎薬の量.Items.Clear()
+
+            If Val(GF(reader("煎じ薬最低量"))) < 19 Then
+                For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 0.5
+                    If i <= 3.5 Then
+                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                    End If
+                    If (i = Int(i)) And i > 3 Then
+                        If Not i = 21 And Not i = 23 And Not i = 27 And Not i = 29 Then
+                            選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                        End If
+                    End If
+                Next
+            Else
+                '　5の倍数だけの生薬　
+                For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 5
+                    If i <= 3.5 Then
+                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                    End If
+                    If (i = Int(i)) And i > 3 Then
+                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                    End If
+                Next
+            End If
+
+            選択薬剤名.ListBox研末の量.Items.Clear()
+
+            ' "未" as the minimum leaves the powder list empty for this herb.
+            ' Only this branch checks for it.
+            If reader("研末薬最低量") <> "未" Then
+
+                '研末のリストボックスへの格納
+                If Val(reader("研末薬最低量")) < 0.01 Then
+                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.001
+                        If i < 0.01F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                            i = Int(i * 1000) / 1000
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        Else
+                            i = 0.01
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.02
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.03
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.04
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.05
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.06
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.07
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.08
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.09
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 0.1
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+
+                            '研末最高量を研末最低量〜研末最高量の配列に格納する。
+                            i = Val(reader("研末薬最高量"))
+                            選択薬剤名.ListBox研末の量.Items.Add(i)
+                        End If
+                    Next
+
+
+                ElseIf Val(reader("研末薬最低量")) < 0.1 Then
+                    i = Val(reader("研末薬最低量"))
+                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.01 Step 0.01
+                        If i < 0.1F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                            i = Int(i * 100) / 100
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i += 0.001
+                        ElseIf i < 0.39F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                            i = Int(i * 100) / 100
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i = Int((i + 0.041) * 1000) / 1000
+                        Else
+                            i = Int(i * 10) / 10
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i = Int((i + 0.1) * 100) / 100
+                        End If
+                    Next
+
+
+                ElseIf Val(reader("研末薬最低量")) < 0.7 Then
+                    i = Val(reader("研末薬最低量"))
+                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.1
+                        If i < 0.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                            i = Int(i * 100) / 100
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i += 0.001
+                        ElseIf i < 1.1F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                            i = Int(i * 10) / 10
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i = Int((i + 0.041) * 100) / 100
+                        Else
+                            i = 1.5
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 2.0
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            i = 2.5
+                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                            Exit For
+                        End If
+                    Next
+                    i = Val(reader("研末薬最高量"))
+                    If Not i = 1.5 And Not i = 2 Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+
+                ElseIf Val(reader("研末薬最低量")) < 2 Then
+                    i = Val(reader("研末薬最低量"))
+                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
+                        If i < 1 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                            i = Int(i * 10) / 10
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i += 0.001
+                        ElseIf i < 1.4F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                            i = Int(i * 1) / 1
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i = Int(i * 100) / 100
+                        Else
+                            i = Int(i * 10) / 10
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i = Int(i * 100) / 100
+                        End If
+                    Next
+
+                Else
+                    i = Val(reader("研末薬最低量"))
+                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
+                        If i < 2.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                            i = Int(i * 10) / 10
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i += 0.001
+                        ElseIf i < 5 Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                            i = Int(i * 1) / 1
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i = Int(i * 100) / 100
+                        Else
+                            i = Int(i * 10) / 10
+                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                            i = Int(i * 100) / 100
+                        End If
+                    Next
+                End If
+            End If
+
+
+            選択薬剤名.TextBox効能インデックス表示.Text = reader("効能インデックス")
+            選択薬剤名.TextBox症候インデックス.Text = reader("症候インデックス")
+            選択薬剤名.TextBox効能と応用.Text = reader("効能と応用")
+            選択薬剤名.TextBox臨床使用の要点.Text = reader("臨床使用の要点")
+            選択薬剤名.TextBox生薬使用の注意点.Text = reader("注意")
+            選択薬剤名.Label参考.Text = reader("参考")
+    End Sub
+
+    ''' <summary>
+    ''' Reduces a herb name to its base: text before the first "･" or "・", then before the first
+    ''' bracket. A half-width "(" is cut first, even when a full-width one comes earlier. Example:
+    ''' "甘草・炙(蜜)" gives "甘草"; a name with no marks is returned unchanged.
+    ''' </summary>
+    Public Sub 生薬選択(ByRef 生薬の名前漢字 As String, ByRef 選択された生薬 As String)
+        '「･」「・」の前までを生薬名とする
+        If InStr(生薬の名前漢字, "･") = 0 And InStr(生薬の名前漢字, "・") = 0 Then
+            選択された生薬 = 生薬の名前漢字
+        ElseIf InStr(生薬の名前漢字, "･") = 0 Then
+            選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "・") - 1)
+        ElseIf InStr(生薬の名前漢字, "・") = 0 Then
+            選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "･") - 1)
+        ElseIf InStr(生薬の名前漢字, "･") > 0 And InStr(生薬の名前漢字, "・") > 0 Then
+            ' With both separators present, cut at whichever comes first.
+            If InStr(生薬の名前漢字, "･") > InStr(生薬の名前漢字, "・") Then
+                選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "・") - 1)
+            Else
+                選択された生薬 = Strings.Left(生薬の名前漢字, InStr(生薬の名前漢字, "･") - 1)
+            End If
+        End If
+
+        '括弧の前までを生薬名とする
+        If InStr(選択された生薬, "(") = 0 And InStr(選択された生薬, "（") = 0 Then
+        ElseIf InStr(選択された生薬, "(") > 0 Then
+            選択された生薬 = Strings.Left(選択された生薬, InStr(選択された生薬, "(") - 1)
+        ElseIf InStr(選択された生薬, "（") > 0 Then
+            選択された生薬 = Strings.Left(選択された生薬, InStr(選択された生薬, "（") - 1)
+        End If
+    End Sub
+
+End Module
