@@ -84,6 +84,7 @@ Public Class Form処方箋印刷の設定
     ''' </summary>
     Private Sub 保険処方からの代入()
         Dim a As Integer = 0
+        ReDim 処方箋記入各行内容(59)    '前に印刷した処方の行を残さない
         For a = 0 To clone表紙_漢方処方加減.DataGridView薬価収載薬品.RowCount - 2
             処方箋記入各行内容(a) = clone表紙_漢方処方加減.DataGridView薬価収載薬品(0, a).Value & "    " & clone表紙_漢方処方加減.DataGridView薬価収載薬品(1, a).Value
 
@@ -116,6 +117,7 @@ Public Class Form処方箋印刷の設定
     ''' </summary>
     Private Sub 自費処方からの代入()
         Dim a As Integer = 0
+        ReDim 処方箋記入各行内容(59)    '前に印刷した処方の行を残さない
         For a = 0 To clone表紙_漢方処方加減.DataGridView薬価未収載薬品.RowCount - 2
             処方箋記入各行内容(a) = clone表紙_漢方処方加減.DataGridView薬価未収載薬品(0, a).Value & "    " & clone表紙_漢方処方加減.DataGridView薬価未収載薬品(1, a).Value
 
