@@ -91,169 +91,169 @@ Module Module1
     Public Sub 投与量選択画面への生薬データ表示(ByVal 選択薬剤名 As Form投与量選択, ByVal reader As OleDbDataReader)
         Dim i As Single '煎じ薬・服用量
 
-            選択薬剤名.LabelID.Text = reader("生薬マスタNo")
-            選択薬剤名.TextBox薬剤名.Text = reader("漢字名前")
+        選択薬剤名.LabelID.Text = reader("生薬マスタNo")
+        選択薬剤名.TextBox薬剤名.Text = reader("漢字名前")
 
-            選択薬剤名.Label処方箋名称.Text = reader("処方箋選択名1")
-            選択薬剤名.Label味.Text = reader("味")
-            選択薬剤名.Label寒熱.Text = reader("寒熱")
-            選択薬剤名.Label経絡.Text = reader("帰経")
-            選択薬剤名.TextBox量.Text = reader("量")
+        選択薬剤名.Label処方箋名称.Text = reader("処方箋選択名1")
+        選択薬剤名.Label味.Text = reader("味")
+        選択薬剤名.Label寒熱.Text = reader("寒熱")
+        選択薬剤名.Label経絡.Text = reader("帰経")
+        選択薬剤名.TextBox量.Text = reader("量")
 
-            選択薬剤名.ListBox煎薬の量.Items.Clear()
+        選択薬剤名.ListBox煎薬の量.Items.Clear()
 
-            If Val(GF(reader("煎じ薬最低量"))) < 19 Then
-                For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 0.5
-                    If i <= 3.5 Then
-                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
-                    End If
-                    If (i = Int(i)) And i > 3 Then
-                        If Not i = 21 And Not i = 23 And Not i = 27 And Not i = 29 Then
-                            選択薬剤名.ListBox煎薬の量.Items.Add(i)
-                        End If
-                    End If
-                Next
-            Else
-                '　5の倍数だけの生薬　
-                For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 5
-                    If i <= 3.5 Then
-                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
-                    End If
-                    If (i = Int(i)) And i > 3 Then
-                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
-                    End If
-                Next
-            End If
-
-            選択薬剤名.ListBox研末の量.Items.Clear()
-
-            ' "未" as the minimum leaves the powder list empty for this herb.
-            ' Only this branch checks for it.
-            If reader("研末薬最低量") <> "未" Then
-
-                '研末のリストボックスへの格納
-                If Val(reader("研末薬最低量")) < 0.01 Then
-                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.001
-                        If i < 0.01F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
-                            i = Int(i * 1000) / 1000
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                        Else
-                            i = 0.01
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.02
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.03
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.04
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.05
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.06
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.07
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.08
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.09
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 0.1
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-
-                            '研末最高量を研末最低量〜研末最高量の配列に格納する。
-                            i = Val(reader("研末薬最高量"))
-                            選択薬剤名.ListBox研末の量.Items.Add(i)
-                        End If
-                    Next
-
-
-                ElseIf Val(reader("研末薬最低量")) < 0.1 Then
-                    i = Val(reader("研末薬最低量"))
-                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.01 Step 0.01
-                        If i < 0.1F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
-                            i = Int(i * 100) / 100
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i += 0.001
-                        ElseIf i < 0.39F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
-                            i = Int(i * 100) / 100
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i = Int((i + 0.041) * 1000) / 1000
-                        Else
-                            i = Int(i * 10) / 10
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i = Int((i + 0.1) * 100) / 100
-                        End If
-                    Next
-
-
-                ElseIf Val(reader("研末薬最低量")) < 0.7 Then
-                    i = Val(reader("研末薬最低量"))
-                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.1
-                        If i < 0.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
-                            i = Int(i * 100) / 100
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i += 0.001
-                        ElseIf i < 1.1F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
-                            i = Int(i * 10) / 10
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i = Int((i + 0.041) * 100) / 100
-                        Else
-                            i = 1.5
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 2.0
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            i = 2.5
-                            If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-                            Exit For
-                        End If
-                    Next
-                    i = Val(reader("研末薬最高量"))
-                    If Not i = 1.5 And Not i = 2 Then 選択薬剤名.ListBox研末の量.Items.Add(i)
-
-                ElseIf Val(reader("研末薬最低量")) < 2 Then
-                    i = Val(reader("研末薬最低量"))
-                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
-                        If i < 1 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
-                            i = Int(i * 10) / 10
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i += 0.001
-                        ElseIf i < 1.4F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
-                            i = Int(i * 1) / 1
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i = Int(i * 100) / 100
-                        Else
-                            i = Int(i * 10) / 10
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i = Int(i * 100) / 100
-                        End If
-                    Next
-
-                Else
-                    i = Val(reader("研末薬最低量"))
-                    For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
-                        If i < 2.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
-                            i = Int(i * 10) / 10
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i += 0.001
-                        ElseIf i < 5 Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
-                            i = Int(i * 1) / 1
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i = Int(i * 100) / 100
-                        Else
-                            i = Int(i * 10) / 10
-                            選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
-                            i = Int(i * 100) / 100
-                        End If
-                    Next
+        If Val(GF(reader("煎じ薬最低量"))) < 19 Then
+            For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 0.5
+                If i <= 3.5 Then
+                    選択薬剤名.ListBox煎薬の量.Items.Add(i)
                 End If
+                If (i = Int(i)) And i > 3 Then
+                    If Not i = 21 And Not i = 23 And Not i = 27 And Not i = 29 Then
+                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                    End If
+                End If
+            Next
+        Else
+            '　5の倍数だけの生薬　
+            For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 5
+                If i <= 3.5 Then
+                    選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                End If
+                If (i = Int(i)) And i > 3 Then
+                    選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                End If
+            Next
+        End If
+
+        選択薬剤名.ListBox研末の量.Items.Clear()
+
+        ' "未" as the minimum leaves the powder list empty for this herb.
+        ' Only this branch checks for it.
+        If reader("研末薬最低量") <> "未" Then
+
+            '研末のリストボックスへの格納
+            If Val(reader("研末薬最低量")) < 0.01 Then
+                For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.001
+                    If i < 0.01F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                        i = Int(i * 1000) / 1000
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                    Else
+                        i = 0.01
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.02
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.03
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.04
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.05
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.06
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.07
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.08
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.09
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 0.1
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+
+                        '研末最高量を研末最低量〜研末最高量の配列に格納する。
+                        i = Val(reader("研末薬最高量"))
+                        選択薬剤名.ListBox研末の量.Items.Add(i)
+                    End If
+                Next
+
+
+            ElseIf Val(reader("研末薬最低量")) < 0.1 Then
+                i = Val(reader("研末薬最低量"))
+                For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.01 Step 0.01
+                    If i < 0.1F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                        i = Int(i * 100) / 100
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i += 0.001
+                    ElseIf i < 0.39F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                        i = Int(i * 100) / 100
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i = Int((i + 0.041) * 1000) / 1000
+                    Else
+                        i = Int(i * 10) / 10
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i = Int((i + 0.1) * 100) / 100
+                    End If
+                Next
+
+
+            ElseIf Val(reader("研末薬最低量")) < 0.7 Then
+                i = Val(reader("研末薬最低量"))
+                For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.1
+                    If i < 0.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                        i = Int(i * 100) / 100
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i += 0.001
+                    ElseIf i < 1.1F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                        i = Int(i * 10) / 10
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i = Int((i + 0.041) * 100) / 100
+                    Else
+                        i = 1.5
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 2.0
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        i = 2.5
+                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        Exit For
+                    End If
+                Next
+                i = Val(reader("研末薬最高量"))
+                If Not i = 1.5 And Not i = 2 Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+
+            ElseIf Val(reader("研末薬最低量")) < 2 Then
+                i = Val(reader("研末薬最低量"))
+                For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
+                    If i < 1 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                        i = Int(i * 10) / 10
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i += 0.001
+                    ElseIf i < 1.4F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                        i = Int(i * 1) / 1
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i = Int(i * 100) / 100
+                    Else
+                        i = Int(i * 10) / 10
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i = Int(i * 100) / 100
+                    End If
+                Next
+
+            Else
+                i = Val(reader("研末薬最低量"))
+                For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
+                    If i < 2.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
+                        i = Int(i * 10) / 10
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i += 0.001
+                    ElseIf i < 5 Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
+                        i = Int(i * 1) / 1
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i = Int(i * 100) / 100
+                    Else
+                        i = Int(i * 10) / 10
+                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        i = Int(i * 100) / 100
+                    End If
+                Next
             End If
+        End If
 
 
-            選択薬剤名.TextBox効能インデックス表示.Text = reader("効能インデックス")
-            選択薬剤名.TextBox症候インデックス.Text = reader("症候インデックス")
-            選択薬剤名.TextBox効能と応用.Text = reader("効能と応用")
-            選択薬剤名.TextBox臨床使用の要点.Text = reader("臨床使用の要点")
-            選択薬剤名.TextBox生薬使用の注意点.Text = reader("注意")
-            選択薬剤名.Label参考.Text = reader("参考")
+        選択薬剤名.TextBox効能インデックス表示.Text = reader("効能インデックス")
+        選択薬剤名.TextBox症候インデックス.Text = reader("症候インデックス")
+        選択薬剤名.TextBox効能と応用.Text = reader("効能と応用")
+        選択薬剤名.TextBox臨床使用の要点.Text = reader("臨床使用の要点")
+        選択薬剤名.TextBox生薬使用の注意点.Text = reader("注意")
+        選択薬剤名.Label参考.Text = reader("参考")
     End Sub
 
     ''' <summary>
