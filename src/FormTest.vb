@@ -35,7 +35,7 @@ Public Class FormTest
 
         command = cn.CreateCommand
 
-        command.CommandText = "SELECT 生薬マスタNo, 漢字名前, 保険名前, 処方箋選択名1, 味, 寒熱, 帰経, 量, 煎じ薬最低量, 煎じ薬最高量, 研末薬最低量, 研末薬最高量, 効能インデックス, 症候インデックス, 効能と応用, 臨床使用の要点, 参考, 注意  FROM 生薬マスタ WHERE 症候インデックス LIKE ? AND INSTR(保険名前,'稀少') = 0"
+        command.CommandText = "SELECT 生薬マスタNo, 漢字名前, 保険名前, 処方箋選択名1, 味, 寒熱, 帰経, 量, 煎じ薬最低量, 煎じ薬最高量, 研末薬最低量, 研末薬最高量, 効能インデックス, 症候インデックス, 効能と応用, 臨床使用の要点, 参考, 注意  FROM 生薬マスタ WHERE 症候インデックス LIKE ? AND (INSTR(保険名前,'稀少') = 0 OR 保険名前 IS NULL)"
         command.Parameters.AddWithValue("?", "%" & Label選択された検索語1.Text & "%")
         reader = command.ExecuteReader()
         While reader.Read()

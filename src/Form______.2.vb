@@ -107,11 +107,11 @@ Partial Public Class Form基本処方選択
                                 選択薬剤名.TextBox薬剤名.Text = reader("漢字名前")
                                 選択薬剤名.Label薬価収載の有無.Text = "薬価未収載"
 
-                                選択薬剤名.Label処方箋名称.Text = reader("処方箋選択名1")
-                                選択薬剤名.Label味.Text = reader("味")
-                                選択薬剤名.Label寒熱.Text = reader("寒熱")
-                                選択薬剤名.Label経絡.Text = reader("帰経")
-                                選択薬剤名.TextBox量.Text = reader("量")
+                                選択薬剤名.Label処方箋名称.Text = GF(reader("処方箋選択名1"))
+                                選択薬剤名.Label味.Text = GF(reader("味"))
+                                選択薬剤名.Label寒熱.Text = GF(reader("寒熱"))
+                                選択薬剤名.Label経絡.Text = GF(reader("帰経"))
+                                選択薬剤名.TextBox量.Text = GF(reader("量"))
 
                                 選択薬剤名.ListBox煎薬の量.Items.Clear()
 
@@ -150,7 +150,9 @@ Partial Public Class Form基本処方選択
                                 選択薬剤名.ListBox研末の量.Items.Clear()
 
                                 '研末のリストボックスへの格納
-                                If Val(reader("研末薬最低量")) < 0.01 Then
+                                ' "未" as the minimum leaves the powder list empty, as for a listed herb.
+                                If GF(reader("研末薬最低量")) = "未" Then
+                                ElseIf Val(reader("研末薬最低量")) < 0.01 Then
                                     i = Val(reader("研末薬最低量"))
                                     ' Minimum below 0.01: thousandths are listed below 0.01, then
                                     ' the fixed hundredths, then the maximum itself, e.g. min
@@ -310,12 +312,12 @@ Partial Public Class Form基本処方選択
                                 End If
 
 
-                                選択薬剤名.TextBox効能インデックス表示.Text = reader("効能インデックス")
-                                選択薬剤名.TextBox症候インデックス.Text = reader("症候インデックス")
-                                選択薬剤名.TextBox効能と応用.Text = reader("効能と応用")
-                                選択薬剤名.TextBox臨床使用の要点.Text = reader("臨床使用の要点")
-                                選択薬剤名.TextBox生薬使用の注意点.Text = reader("注意")
-                                選択薬剤名.Label参考.Text = reader("参考")
+                                選択薬剤名.TextBox効能インデックス表示.Text = GF(reader("効能インデックス"))
+                                選択薬剤名.TextBox症候インデックス.Text = GF(reader("症候インデックス"))
+                                選択薬剤名.TextBox効能と応用.Text = GF(reader("効能と応用"))
+                                選択薬剤名.TextBox臨床使用の要点.Text = GF(reader("臨床使用の要点"))
+                                選択薬剤名.TextBox生薬使用の注意点.Text = GF(reader("注意"))
+                                選択薬剤名.Label参考.Text = GF(reader("参考"))
 
                                 '属類で複数選択の生薬がある場合（当帰など）は複数回表示される、その場合、検索のある行（各漢方方剤構成生薬が一致した行）を選択している方剤構成生薬（選択方剤構成生薬）で置き換える必要がある。ただし、当帰・頭尾と頭尾を使って方剤検索した場合、当帰・頭尾を選択しているのであるから頭尾という本来の属類先頭生薬に置き換える必要がある。これが生薬マスターから選択された生薬の先頭の生薬名　である。
                                 選択薬剤名.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 各漢方方剤構成生薬
@@ -383,7 +385,7 @@ Partial Public Class Form基本処方選択
                 Else
                 End If
 
-                選択方剤構成生薬 = reader("処方箋選択名1")
+                選択方剤構成生薬 = GF(reader("処方箋選択名1"))
                 生薬マスターにあるか = "有"  'このレコードがある場合、すべての方剤構成生薬を使っている、つまり、使っていない構成生薬は表記されない。
             End If
 

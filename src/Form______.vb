@@ -413,8 +413,8 @@ Partial Public Class Form基本処方選択
         総構成生薬数薬価未収載 = clone表紙_漢方処方加減.DataGridView薬価未収載薬品.RowCount - 1
         Do
             検索位置 = 方剤構成文字列.IndexOf("　")
-            ' The test is > 0, not >= 0, so a leading full-width space drops into the Else branch:
-            ' the whole remaining text becomes one herb and the loop ends. With no space at all,
+            ' The test is > 0, not >= 0, so a full-width space at the start of the text drops into
+            ' the Else branch: the whole text becomes one herb and the loop ends. With no space at all,
             ' IndexOf returns -1 and the text is also taken as one item, even when it is empty.
             If 検索位置 > 0 Then
                 構成生薬配列(構成生薬の数) = 方剤構成文字列.Substring(0, 検索位置)
@@ -422,9 +422,9 @@ Partial Public Class Form基本処方選択
                 方剤構成各要素の生薬マスタ検索(構成生薬配列(構成生薬の数), 投与量指定の有無, 総構成生薬数薬価収載, 総構成生薬数薬価未収載)
 
                 構成生薬の数 = 構成生薬の数 + 1
-                方剤構成文字列 = 方剤構成文字列.Substring(検索位置 + 1)
-                ' A trailing full-width space ends the loop here, so no empty name is ever looked
-                ' up after it.
+                方剤構成文字列 = 方剤構成文字列.Substring(検索位置 + 1).TrimStart("　"c)
+                ' Further full-width spaces after a name are dropped, and a trailing one ends the
+                ' loop here, so no empty name is ever looked up after it.
                 If 方剤構成文字列 = "" Then
                     Exit Do
                 End If

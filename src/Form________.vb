@@ -37,8 +37,10 @@ Public Class Form処方箋印刷の設定
 
 
         Dim x, y, x1, y1 As Integer
-        ' Assigning Text to an Integer converts it implicitly; empty or non-numeric text throws
-        ' before the database is opened.
+        ' Assigning Text to an Integer converts it implicitly. Empty or non-numeric text is not
+        ' saved, so the row keeps the last numbers.
+        If Not (IsNumeric(clone処方箋印刷の設定.TextBox保険用紙左端からの距離.Text) And IsNumeric(clone処方箋印刷の設定.TextBox保険用紙上端からの距離.Text) _
+            And IsNumeric(clone処方箋印刷の設定.TextBox自費用紙左端からの距離.Text) And IsNumeric(clone処方箋印刷の設定.TextBox自費用紙上端からの距離.Text)) Then Exit Sub
         x = clone処方箋印刷の設定.TextBox保険用紙左端からの距離.Text
         y = clone処方箋印刷の設定.TextBox保険用紙上端からの距離.Text
         x1 = clone処方箋印刷の設定.TextBox自費用紙左端からの距離.Text

@@ -108,6 +108,8 @@ Public Class Form方剤構成の生薬選択
     Private Sub ListBox候補生薬_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox候補生薬.SelectedIndexChanged
         Dim rr As Integer = 0
         Dim nn As String = ""
+        ' Clearing the list, or a deselect, leaves no herb to add.
+        If ListBox候補生薬.SelectedIndex < 0 Then Exit Sub
 
         ' The name is cut before the first "･" or "・" and then before "（" or "(". For example,
         ' "桂皮・ケイヒ(樹皮)" gives "桂皮". If both dots are present, the "・" cut runs last and wins.

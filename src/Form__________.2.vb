@@ -217,7 +217,7 @@ Public Class Form症状で構成生薬を選択
         command.CommandText = "SELECT 生薬マスタNo, 漢字名前, 保険名前, 処方箋選択名1, 味, 寒熱, 帰経, 量, " _
                      & "煎じ薬最低量, 煎じ薬最高量, 研末薬最低量, 研末薬最高量, 効能インデックス, " _
                      & "症候インデックス, 効能と応用, 臨床使用の要点, 参考, 注意  FROM 生薬マスタ WHERE " _
-                     & "INSTR(保険名前,'稀少') = 0"                     '除く
+                     & "INSTR(保険名前,'稀少') = 0 OR 保険名前 IS NULL"                     '除く
         reader = command.ExecuteReader()                                                                        '《Readerオブジェクトの生成》
         While reader.Read()                                                                                     '《次のレコードがあればTrue》
             Dim 漢字名前 As String = reader("漢字名前")

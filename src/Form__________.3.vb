@@ -45,7 +45,7 @@ Public Class Form薬効症状の集約リスト
         End If
 
         Me.cn.Close()
-        Me.command.Dispose()
+        If Me.command IsNot Nothing Then Me.command.Dispose()
         Me.cn.Dispose()
     End Sub
 End Class

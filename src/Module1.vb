@@ -94,11 +94,11 @@ Module Module1
         選択薬剤名.LabelID.Text = reader("生薬マスタNo")
         選択薬剤名.TextBox薬剤名.Text = reader("漢字名前")
 
-        選択薬剤名.Label処方箋名称.Text = reader("処方箋選択名1")
-        選択薬剤名.Label味.Text = reader("味")
-        選択薬剤名.Label寒熱.Text = reader("寒熱")
-        選択薬剤名.Label経絡.Text = reader("帰経")
-        選択薬剤名.TextBox量.Text = reader("量")
+        選択薬剤名.Label処方箋名称.Text = GF(reader("処方箋選択名1"))
+        選択薬剤名.Label味.Text = GF(reader("味"))
+        選択薬剤名.Label寒熱.Text = GF(reader("寒熱"))
+        選択薬剤名.Label経絡.Text = GF(reader("帰経"))
+        選択薬剤名.TextBox量.Text = GF(reader("量"))
 
         選択薬剤名.ListBox煎薬の量.Items.Clear()
 
@@ -128,7 +128,6 @@ Module Module1
         選択薬剤名.ListBox研末の量.Items.Clear()
 
         ' "未" as the minimum leaves the powder list empty for this herb.
-        ' Only this branch checks for it.
         If reader("研末薬最低量") <> "未" Then
 
             '研末のリストボックスへの格納
@@ -248,12 +247,12 @@ Module Module1
         End If
 
 
-        選択薬剤名.TextBox効能インデックス表示.Text = reader("効能インデックス")
-        選択薬剤名.TextBox症候インデックス.Text = reader("症候インデックス")
-        選択薬剤名.TextBox効能と応用.Text = reader("効能と応用")
-        選択薬剤名.TextBox臨床使用の要点.Text = reader("臨床使用の要点")
-        選択薬剤名.TextBox生薬使用の注意点.Text = reader("注意")
-        選択薬剤名.Label参考.Text = reader("参考")
+        選択薬剤名.TextBox効能インデックス表示.Text = GF(reader("効能インデックス"))
+        選択薬剤名.TextBox症候インデックス.Text = GF(reader("症候インデックス"))
+        選択薬剤名.TextBox効能と応用.Text = GF(reader("効能と応用"))
+        選択薬剤名.TextBox臨床使用の要点.Text = GF(reader("臨床使用の要点"))
+        選択薬剤名.TextBox生薬使用の注意点.Text = GF(reader("注意"))
+        選択薬剤名.Label参考.Text = GF(reader("参考"))
     End Sub
 
     ''' <summary>

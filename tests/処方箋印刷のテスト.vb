@@ -18,6 +18,11 @@ Public Class 処方箋印刷のテスト
         Assert.Equal("130", 設定.TextBox自費用紙上端からの距離.Text)
         設定.TextBox自費用紙上端からの距離.Text = "120"
         イベントを起こす(設定.TextBox自費用紙上端からの距離, "OnLostFocus", EventArgs.Empty)
+        設定.TextBox保険用紙左端からの距離.Text = ""
+        イベントを起こす(設定.TextBox保険用紙左端からの距離, "OnLostFocus", EventArgs.Empty)
+        画面を閉じる()
+
+        Assert.Equal({"50", "120"}, {設定を開く().TextBox保険用紙左端からの距離.Text, clone処方箋印刷の設定.TextBox自費用紙上端からの距離.Text})
         画面を閉じる()
     End Sub
 

@@ -97,6 +97,11 @@ Public Class 基本処方選択のテスト
                     End Sub, Sub() 基本.Command処方の内容の量を決めながら転記.PerformClick())
         Assert.Equal({"大黄", "甘草"}, 列の値(主.DataGridView薬価収載薬品, 0))
         Assert.Equal({"1g", "0.4g研末"}, 列の値(主.DataGridView薬価収載薬品, 1))
+
+        方剤を選ぶ(基本, "さ")
+        モーダル画面を操作(量を選ぶ(1), Sub() 基本.Command処方の内容の量を決めながら転記.PerformClick())
+        Assert.Equal({"黄連"}, 列の値(主.DataGridView薬価未収載薬品, 0))
+        Assert.Equal({"1.5g"}, 列の値(主.DataGridView薬価未収載薬品, 1))
         画面を閉じる()
     End Sub
 

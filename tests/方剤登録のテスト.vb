@@ -9,6 +9,7 @@ Public Class 方剤登録のテスト
         選択.TextBox生薬ひらがな検索.Text = "かん"
         Assert.Equal({"甘草"}, 選択.ListBox候補生薬.Items.Cast(Of String))
         選択.ListBox候補生薬.SelectedIndex = 0
+        選択.ListBox候補生薬.SelectedIndex = -1
         選択.TextBox生薬漢字検索.Text = "当帰"
         Assert.Equal({"当帰", "当帰・頭尾"}, 選択.ListBox候補生薬.Items.Cast(Of String))
         選択.ListBox候補生薬.SelectedIndex = 1
