@@ -89,6 +89,9 @@ Module Module1
     ''' 生薬マスタの行から、Form投与量選択の表示と煎薬・研末の量のリストを作る。
     ''' </summary>
     Public Sub 投与量選択画面への生薬データ表示(ByVal 選択薬剤名 As Form投与量選択, ByVal reader As OleDbDataReader)
+        ' i is the loop counter for every dose list and is a Single, so 0.001 and 0.01 steps drift
+        ' off exact decimals. The loops below assign to i inside the body, and in a VB For loop
+        ' that assignment moves where the next step starts.
         Dim i As Single '煎じ薬・服用量
 
         選択薬剤名.LabelID.Text = reader("生薬マスタNo")
@@ -102,12 +105,21 @@ Module Module1
 
         選択薬剤名.ListBox煎薬の量.Items.Clear()
 
+        ' Below 19 the decoction list steps by 0.5; at 19 or more it steps
+        ' by 5 from the minimum, e.g. 20 to 40 gives 20, 25, 30, 35, 40.
         If Val(GF(reader("煎じ薬最低量"))) < 19 Then
-            For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 0.5
+            ' Halves are kept only up to 3.5 and whole numbers only above
+            ' 3, e.g. min 1 and max 6 give 1, 1.5, 2, 2.5, 3, 3.5, 4, 5,
+            ' 6. Halves are exact in Single, so the comparison with Int(i)
+            ' holds.
+            For i = Val(reader("煎じ薬最低量")) To Val(reader("煎じ薬最高量")) Step 0.5
                 If i <= 3.5 Then
                     選択薬剤名.ListBox煎薬の量.Items.Add(i)
                 End If
                 If (i = Int(i)) And i > 3 Then
+                    ' 21, 23, 27 and 29 are never offered. This matters
+                    ' only when the minimum is under 19 and the maximum is
+                    ' above 20.
                     If Not i = 21 And Not i = 23 And Not i = 27 And Not i = 29 Then
                         選択薬剤名.ListBox煎薬の量.Items.Add(i)
                     End If
@@ -132,11 +144,22 @@ Module Module1
 
             '研末のリストボックスへの格納
             If Val(reader("研末薬最低量")) < 0.01 Then
+                ' Minimum below 0.01: thousandths are listed below 0.01, then
+                ' the fixed hundredths, then the maximum itself, e.g. min
+                ' 0.005 and max 0.2 end with 0.01 to 0.1 and then 0.2.
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.001
+                    ' The F suffix keeps the comparison in Single. Against the
+                    ' Double 0.01, a Single 0.01 would still count as less,
+                    ' because its stored value is slightly below 0.01.
                     If i < 0.01F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 1000) / 1000
                         選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                     Else
+                        ' Once the counter reaches 0.01, the fixed hundredths
+                        ' 0.01 to 0.1 are listed, each only if it does not
+                        ' exceed the maximum. i then ends on the maximum, so
+                        ' the next 0.001 step passes the loop limit and this
+                        ' list is added once.
                         i = 0.01
                         If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
                         i = 0.02
@@ -167,6 +190,12 @@ Module Module1
 
             ElseIf Val(reader("研末薬最低量")) < 0.1 Then
                 i = Val(reader("研末薬最低量"))
+                ' Minimum from 0.01 to below 0.1. The limit is the maximum
+                ' plus 0.01 so the drifting counter still reaches the maximum.
+                ' Adding 0.001 after listing puts the counter just above the
+                ' next hundredth, so truncation lands on it and not one below,
+                ' e.g. 0.05 becomes 0.051, the step gives 0.061, and that is
+                ' listed as 0.06.
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.01 Step 0.01
                     If i < 0.1F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 100) / 100
@@ -175,8 +204,17 @@ Module Module1
                     ElseIf i < 0.39F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
                         i = Int(i * 100) / 100
                         選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        ' From 0.1 up to 0.39 the +0.041 and the 0.01 step
+                        ' move 0.05 at a time. For example 0.1 becomes 0.141,
+                        ' then 0.151, listed as 0.15, then 0.2 and so on. 0.35
+                        ' becomes 0.401, which falls into the tenths branch
+                        ' and is listed as 0.4.
                         i = Int((i + 0.041) * 1000) / 1000
                     Else
+                        ' At 0.39 and above the list goes in tenths. i is set
+                        ' to the next tenth and the following truncation drops
+                        ' the 0.01 step, e.g. 0.4 becomes 0.5, the step gives
+                        ' 0.51, and that is listed as 0.5.
                         i = Int(i * 10) / 10
                         選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int((i + 0.1) * 100) / 100
@@ -186,6 +224,11 @@ Module Module1
 
             ElseIf Val(reader("研末薬最低量")) < 0.7 Then
                 i = Val(reader("研末薬最低量"))
+                ' Minimum from 0.1 to below 0.7: tenths up to 1.0, with the
+                ' +0.001 and +0.041 offsets keeping truncation on the intended
+                ' tenth. At 1.1 or more only 1.5, 2 and 2.5 within the maximum
+                ' follow, e.g. min 0.3 and max 2 give 0.3, 0.4 to 1.0, then
+                ' 1.5 and 2.
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.1
                     If i < 0.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 100) / 100
@@ -196,6 +239,9 @@ Module Module1
                         選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int((i + 0.041) * 100) / 100
                     Else
+                        ' Exit For is required. Without it the counter would
+                        ' step on from 2.5 and, with a maximum of 2.6 or more,
+                        ' list 1.5, 2 and 2.5 again.
                         i = 1.5
                         If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
                         i = 2.0
@@ -205,11 +251,19 @@ Module Module1
                         Exit For
                     End If
                 Next
+                ' The maximum is appended after the loop unless it is 1.5 or
+                ' 2, which the fixed list already holds. So 1.1 to 1.4 appear
+                ' only when one of them is the maximum.
                 i = Val(reader("研末薬最高量"))
                 If Not i = 1.5 And Not i = 2 Then 選択薬剤名.ListBox研末の量.Items.Add(i)
 
             ElseIf Val(reader("研末薬最低量")) < 2 Then
                 i = Val(reader("研末薬最低量"))
+                ' Minimum from 0.7 to below 2: 0.5 steps up to the maximum
+                ' plus 0.4, which lets drift still reach the maximum without
+                ' going a whole step past it. Below 1 the list uses tenths,
+                ' from 1 to below 1.4 whole numbers, and tenths above that,
+                ' e.g. min 0.8 and max 3 give 0.8, 1, 1.5, 2, 2.5, 3.
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
                     If i < 1 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 10) / 10
@@ -228,6 +282,8 @@ Module Module1
 
             Else
                 i = Val(reader("研末薬最低量"))
+                ' Minimum 2 or more: the same pattern, with the thresholds
+                ' moved to 2.5 and 5.
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
                     If i < 2.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 10) / 10
