@@ -39,15 +39,14 @@ Partial Public Class Form基本処方選択
         ' several grid rows.
         While reader.Read() = True
 
-            Dim 選択した生薬は生薬マスターにあったか As String = "無"
+            Dim 重複投薬 As String = "無"
 
             '今回選択した生薬が重複しているかどうかチェック。生薬マスターの第何レコード目であったかの検索なので、複数選択される。
-            Dim 生薬マスターにあったか As Object = reader("生薬マスタNo")
             ' A row is used only when this call leaves the flag at "無". The master number is what
             ' gets checked.
-            Call 重複投薬チェック(生薬マスターにあったか, 選択した生薬は生薬マスターにあったか)
+            Call 重複投薬チェック(reader("生薬マスタNo"), 重複投薬)
 
-            If 選択した生薬は生薬マスターにあったか = "無" Then
+            If 重複投薬 = "無" Then
 
                 選択方剤構成生薬 = reader("漢字名前")
 
@@ -93,19 +92,19 @@ Partial Public Class Form基本処方選択
                             ' The dialog is modal and its choice is not read back here. The reader
                             ' stays on this row and the connection stays open until the dialog
                             ' closes.
-                            Using 選択薬剤名 As New Form投与量選択()
+                            Using 投与量選択画面 As New Form投与量選択()
                                 If GF(reader("保険名前")) = "稀少" Then
-                                    選択薬剤名.Label稀少マーク.Visible = True
+                                    投与量選択画面.Label稀少マーク.Visible = True
                                 Else
-                                    選択薬剤名.Label稀少マーク.Visible = False
+                                    投与量選択画面.Label稀少マーク.Visible = False
                                 End If
-                                選択薬剤名.Label薬価収載の有無.Text = "薬価未収載"
-                                投与量選択画面への生薬データ表示(選択薬剤名, reader)
+                                投与量選択画面.Label薬価収載の有無.Text = "薬価未収載"
+                                投与量選択画面への生薬データ表示(投与量選択画面, reader)
 
                                 '属類で複数選択の生薬がある場合（当帰など）は複数回表示される、その場合、検索のある行（各漢方方剤構成生薬が一致した行）を選択している方剤構成生薬（選択方剤構成生薬）で置き換える必要がある。ただし、当帰・頭尾と頭尾を使って方剤検索した場合、当帰・頭尾を選択しているのであるから頭尾という本来の属類先頭生薬に置き換える必要がある。これが生薬マスターから選択された生薬の先頭の生薬名　である。
-                                選択薬剤名.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 各漢方方剤構成生薬
+                                投与量選択画面.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 各漢方方剤構成生薬
 
-                                選択薬剤名.ShowDialog()
+                                投与量選択画面.ShowDialog()
                             End Using ' Dispose()が自動的に呼び出される
 
                         Else
@@ -133,16 +132,16 @@ Partial Public Class Form基本処方選択
                         End If
                     Else
                         If 投与量指定の有無 = "with_gram" Then
-                            Using 選択薬剤名 As New Form投与量選択()
+                            Using 投与量選択画面 As New Form投与量選択()
                                 '　選択できる生薬が返ってきたので、薬剤情報を表示させ、煎薬の量、研末の量を選択する。
-                                選択薬剤名.Label稀少マーク.Visible = False
-                                選択薬剤名.Label薬価収載の有無.Text = "薬価収載"
-                                投与量選択画面への生薬データ表示(選択薬剤名, reader)
+                                投与量選択画面.Label稀少マーク.Visible = False
+                                投与量選択画面.Label薬価収載の有無.Text = "薬価収載"
+                                投与量選択画面への生薬データ表示(投与量選択画面, reader)
 
                                 '属類で複数選択の生薬がある場合（当帰など）は複数回表示される、その場合、検索のある行（各漢方方剤構成生薬が一致した行）を選択している方剤構成生薬（選択方剤構成生薬）で置き換える必要がある。ただし、当帰・頭尾と頭尾を使って方剤検索した場合、当帰・頭尾を選択しているのであるから頭尾という本来の属類先頭生薬に置き換える必要がある。これが生薬マスターから選択された生薬の先頭の生薬名　である。
-                                選択薬剤名.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 各漢方方剤構成生薬
+                                投与量選択画面.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 各漢方方剤構成生薬
 
-                                選択薬剤名.ShowDialog()
+                                投与量選択画面.ShowDialog()
                             End Using ' Dispose()が自動的に呼び出される
 
                         Else

@@ -106,42 +106,42 @@ Public Class Form方剤構成の生薬選択
     End Sub
 
     Private Sub ListBox候補生薬_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox候補生薬.SelectedIndexChanged
-        Dim rr As Integer = 0
-        Dim nn As String = ""
+        Dim 区切り位置 As Integer = 0
+        Dim 生薬名 As String = ""
         ' Clearing the list, or a deselect, leaves no herb to add.
         If ListBox候補生薬.SelectedIndex < 0 Then Exit Sub
 
         ' The name is cut before the first "･" or "・" and then before "（" or "(". For example,
         ' "桂皮・ケイヒ(樹皮)" gives "桂皮". If both dots are present, the "・" cut runs last and wins.
         If InStr(ListBox候補生薬.Text, "･") > 0 Then
-            rr = ListBox候補生薬.Text.IndexOf("･") 'IndexOfメソッドの戻り値は、Integer型です。
-            nn = ListBox候補生薬.Text.Substring(0, rr)   'Substringメソッドの戻り値もString型です。
+            区切り位置 = ListBox候補生薬.Text.IndexOf("･") 'IndexOfメソッドの戻り値は、Integer型です。
+            生薬名 = ListBox候補生薬.Text.Substring(0, 区切り位置)   'Substringメソッドの戻り値もString型です。
         End If
         If InStr(ListBox候補生薬.Text, "・") > 0 Then
-            rr = ListBox候補生薬.Text.IndexOf("・") 'IndexOfメソッドの戻り値は、Integer型です。
-            nn = ListBox候補生薬.Text.Substring(0, rr)   'Substringメソッドの戻り値もString型です。
+            区切り位置 = ListBox候補生薬.Text.IndexOf("・") 'IndexOfメソッドの戻り値は、Integer型です。
+            生薬名 = ListBox候補生薬.Text.Substring(0, 区切り位置)   'Substringメソッドの戻り値もString型です。
         End If
         If InStr(ListBox候補生薬.Text, "･") = 0 And InStr(ListBox候補生薬.Text, "・") = 0 Then
-            nn = ListBox候補生薬.Text
+            生薬名 = ListBox候補生薬.Text
         End If
 
 
 
-        rr = 0
-        If InStr(nn, "（") > 0 Then
-            rr = nn.IndexOf("（") 'IndexOfメソッドの戻り値は、Integer型です。
-            nn = nn.Substring(0, rr)   'Substringメソッドの戻り値もString型です。
+        区切り位置 = 0
+        If InStr(生薬名, "（") > 0 Then
+            区切り位置 = 生薬名.IndexOf("（") 'IndexOfメソッドの戻り値は、Integer型です。
+            生薬名 = 生薬名.Substring(0, 区切り位置)   'Substringメソッドの戻り値もString型です。
         End If
-        If InStr(nn, "(") > 0 Then
-            rr = nn.IndexOf("(") 'IndexOfメソッドの戻り値は、Integer型です。
-            nn = nn.Substring(0, rr)   'Substringメソッドの戻り値もString型です。
+        If InStr(生薬名, "(") > 0 Then
+            区切り位置 = 生薬名.IndexOf("(") 'IndexOfメソッドの戻り値は、Integer型です。
+            生薬名 = 生薬名.Substring(0, 区切り位置)   'Substringメソッドの戻り値もString型です。
         End If
 
         If TextBox構成生薬.Text = "" Then
-            TextBox構成生薬.Text = nn
+            TextBox構成生薬.Text = 生薬名
         Else
             ' Herbs are separated by a full-width space.
-            TextBox構成生薬.Text = TextBox構成生薬.Text & "　" & nn
+            TextBox構成生薬.Text = TextBox構成生薬.Text & "　" & 生薬名
         End If
     End Sub
 

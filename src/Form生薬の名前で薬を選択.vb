@@ -145,17 +145,17 @@ Public Class Form生薬の名前で薬を選択
             Exit Sub
         End If
 
-        Dim iiii As Integer
+        Dim 生薬マスタNo As Integer
         ' Val gives 0 when the ID cell is empty or not numeric.
-        iiii = CInt(Val(DataGridView候補生薬.Item(1, y).Value))
+        生薬マスタNo = CInt(Val(DataGridView候補生薬.Item(1, y).Value))
 
-        Dim 足りませんでした As String
-        足りませんでした = "無"
+        Dim 重複投薬 As String
+        重複投薬 = "無"
 
-        Call 重複投薬チェック(iiii, 足りませんでした)
+        Call 重複投薬チェック(生薬マスタNo, 重複投薬)
         ' The dose is set only when the flag is still "無" after the duplicate check.
-        If 足りませんでした = "無" Then
-            Call DataGridで選んだ生薬の量を決める(iiii)
+        If 重複投薬 = "無" Then
+            Call DataGridで選んだ生薬の量を決める(生薬マスタNo)
 
         End If
 

@@ -13,7 +13,7 @@ Public Class Form症状で構成生薬を選択
         clone症状で構成生薬を選択 = Nothing
     End Sub
 
-    Private Sub Form弁証論治で構成生薬を選択_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form症状で構成生薬を選択_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '従属するformに依存したSDIなWindowについての章(はじめよう C#) Ｐ.３７０
         Me.SetDesktopLocation(0, 32)
         ' The starting height of 406 keeps the results grid mostly out of view until a symptom is
@@ -276,12 +276,12 @@ Public Class Form症状で構成生薬を選択
             Exit Sub
         Else
             ' Val gives 0 when the ID cell holds no number.
-            Dim z As Integer = Val(DataGridView検索結果のリスト.Item(6, select_index).Value)                    'マスタNo
+            Dim 生薬マスタNo As Integer = Val(DataGridView検索結果のリスト.Item(6, select_index).Value)                    'マスタNo
             Dim 重複投薬処理 As String = "無"
-            重複投薬チェック(z, 重複投薬処理)
+            重複投薬チェック(生薬マスタNo, 重複投薬処理)
             ' The dose step runs only when 重複投薬処理 is still 無 after the duplicate check.
             If 重複投薬処理 = "無" Then
-                DataGridで選んだ生薬の量を決める(z)
+                DataGridで選んだ生薬の量を決める(生薬マスタNo)
             End If
         End If
     End Sub

@@ -64,19 +64,19 @@ Module Module1
         reader = command.ExecuteReader()
 
         If reader.Read() Then
-            Using 選択薬剤名 As New Form投与量選択()
-                選択薬剤名.Label稀少マーク.Visible = (GF(reader("保険名前")) = "稀少")
+            Using 投与量選択画面 As New Form投与量選択()
+                投与量選択画面.Label稀少マーク.Visible = (GF(reader("保険名前")) = "稀少")
                 If GF(reader("保険名前")) = "" Or GF(reader("保険名前")) = "稀少" Then
-                    選択薬剤名.Label薬価収載の有無.Text = "薬価未収載"
+                    投与量選択画面.Label薬価収載の有無.Text = "薬価未収載"
                 Else
-                    選択薬剤名.Label薬価収載の有無.Text = "薬価収載"
+                    投与量選択画面.Label薬価収載の有無.Text = "薬価収載"
                 End If
-                投与量選択画面への生薬データ表示(選択薬剤名, reader)
+                投与量選択画面への生薬データ表示(投与量選択画面, reader)
 
                 生薬選択(GF(reader("漢字名前")), 先頭の生薬名)
-                選択薬剤名.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 先頭の生薬名
+                投与量選択画面.Label生薬マスターから選択された生薬の先頭の生薬名.Text = 先頭の生薬名
 
-                選択薬剤名.ShowDialog()
+                投与量選択画面.ShowDialog()
             End Using
         End If
 
@@ -88,22 +88,22 @@ Module Module1
     ''' <summary>
     ''' 生薬マスタの行から、Form投与量選択の表示と煎薬・研末の量のリストを作る。
     ''' </summary>
-    Public Sub 投与量選択画面への生薬データ表示(ByVal 選択薬剤名 As Form投与量選択, ByVal reader As OleDbDataReader)
+    Public Sub 投与量選択画面への生薬データ表示(ByVal 投与量選択画面 As Form投与量選択, ByVal reader As OleDbDataReader)
         ' i is the loop counter for every dose list and is a Single, so 0.001 and 0.01 steps drift
         ' off exact decimals. The loops below assign to i inside the body, and in a VB For loop
         ' that assignment moves where the next step starts.
         Dim i As Single '煎じ薬・服用量
 
-        選択薬剤名.LabelID.Text = reader("生薬マスタNo")
-        選択薬剤名.TextBox薬剤名.Text = reader("漢字名前")
+        投与量選択画面.LabelID.Text = reader("生薬マスタNo")
+        投与量選択画面.TextBox薬剤名.Text = reader("漢字名前")
 
-        選択薬剤名.Label処方箋名称.Text = GF(reader("処方箋選択名1"))
-        選択薬剤名.Label味.Text = GF(reader("味"))
-        選択薬剤名.Label寒熱.Text = GF(reader("寒熱"))
-        選択薬剤名.Label経絡.Text = GF(reader("帰経"))
-        選択薬剤名.TextBox量.Text = GF(reader("量"))
+        投与量選択画面.Label処方箋名称.Text = GF(reader("処方箋選択名1"))
+        投与量選択画面.Label味.Text = GF(reader("味"))
+        投与量選択画面.Label寒熱.Text = GF(reader("寒熱"))
+        投与量選択画面.Label経絡.Text = GF(reader("帰経"))
+        投与量選択画面.TextBox量.Text = GF(reader("量"))
 
-        選択薬剤名.ListBox煎薬の量.Items.Clear()
+        投与量選択画面.ListBox煎薬の量.Items.Clear()
 
         ' Below 19 the decoction list steps by 0.5; at 19 or more it steps
         ' by 5 from the minimum, e.g. 20 to 40 gives 20, 25, 30, 35, 40.
@@ -114,14 +114,14 @@ Module Module1
             ' holds.
             For i = Val(reader("煎じ薬最低量")) To Val(reader("煎じ薬最高量")) Step 0.5
                 If i <= 3.5 Then
-                    選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                    投与量選択画面.ListBox煎薬の量.Items.Add(i)
                 End If
                 If (i = Int(i)) And i > 3 Then
                     ' 21, 23, 27 and 29 are never offered. This matters
                     ' only when the minimum is under 19 and the maximum is
                     ' above 20.
                     If Not i = 21 And Not i = 23 And Not i = 27 And Not i = 29 Then
-                        選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                        投与量選択画面.ListBox煎薬の量.Items.Add(i)
                     End If
                 End If
             Next
@@ -129,15 +129,15 @@ Module Module1
             '　5の倍数だけの生薬　
             For i = reader("煎じ薬最低量") To reader("煎じ薬最高量") Step 5
                 If i <= 3.5 Then
-                    選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                    投与量選択画面.ListBox煎薬の量.Items.Add(i)
                 End If
                 If (i = Int(i)) And i > 3 Then
-                    選択薬剤名.ListBox煎薬の量.Items.Add(i)
+                    投与量選択画面.ListBox煎薬の量.Items.Add(i)
                 End If
             Next
         End If
 
-        選択薬剤名.ListBox研末の量.Items.Clear()
+        投与量選択画面.ListBox研末の量.Items.Clear()
 
         ' "未" as the minimum leaves the powder list empty for this herb.
         If reader("研末薬最低量") <> "未" Then
@@ -153,7 +153,7 @@ Module Module1
                     ' because its stored value is slightly below 0.01.
                     If i < 0.01F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 1000) / 1000
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                     Else
                         ' Once the counter reaches 0.01, the fixed hundredths
                         ' 0.01 to 0.1 are listed, each only if it does not
@@ -161,29 +161,29 @@ Module Module1
                         ' the next 0.001 step passes the loop limit and this
                         ' list is added once.
                         i = 0.01
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.02
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.03
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.04
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.05
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.06
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.07
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.08
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.09
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 0.1
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
 
                         '研末最高量を研末最低量〜研末最高量の配列に格納する。
                         i = Val(reader("研末薬最高量"))
-                        選択薬剤名.ListBox研末の量.Items.Add(i)
+                        投与量選択画面.ListBox研末の量.Items.Add(i)
                     End If
                 Next
 
@@ -199,11 +199,11 @@ Module Module1
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.01 Step 0.01
                     If i < 0.1F Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 100) / 100
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i += 0.001
                     ElseIf i < 0.39F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
                         i = Int(i * 100) / 100
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         ' From 0.1 up to 0.39 the +0.041 and the 0.01 step
                         ' move 0.05 at a time. For example 0.1 becomes 0.141,
                         ' then 0.151, listed as 0.15, then 0.2 and so on. 0.35
@@ -216,7 +216,7 @@ Module Module1
                         ' the 0.01 step, e.g. 0.4 becomes 0.5, the step gives
                         ' 0.51, and that is listed as 0.5.
                         i = Int(i * 10) / 10
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int((i + 0.1) * 100) / 100
                     End If
                 Next
@@ -232,22 +232,22 @@ Module Module1
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) Step 0.1
                     If i < 0.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 100) / 100
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i += 0.001
                     ElseIf i < 1.1F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
                         i = Int(i * 10) / 10
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int((i + 0.041) * 100) / 100
                     Else
                         ' Exit For is required. Without it the counter would
                         ' step on from 2.5 and, with a maximum of 2.6 or more,
                         ' list 1.5, 2 and 2.5 again.
                         i = 1.5
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 2.0
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         i = 2.5
-                        If i <= Val(reader("研末薬最高量")) Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                        If i <= Val(reader("研末薬最高量")) Then 投与量選択画面.ListBox研末の量.Items.Add(i)
                         Exit For
                     End If
                 Next
@@ -255,7 +255,7 @@ Module Module1
                 ' 2, which the fixed list already holds. So 1.1 to 1.4 appear
                 ' only when one of them is the maximum.
                 i = Val(reader("研末薬最高量"))
-                If Not i = 1.5 And Not i = 2 Then 選択薬剤名.ListBox研末の量.Items.Add(i)
+                If Not i = 1.5 And Not i = 2 Then 投与量選択画面.ListBox研末の量.Items.Add(i)
 
             ElseIf Val(reader("研末薬最低量")) < 2 Then
                 i = Val(reader("研末薬最低量"))
@@ -267,15 +267,15 @@ Module Module1
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
                     If i < 1 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 10) / 10
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i += 0.001
                     ElseIf i < 1.4F Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
                         i = Int(i * 1) / 1
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int(i * 100) / 100
                     Else
                         i = Int(i * 10) / 10
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int(i * 100) / 100
                     End If
                 Next
@@ -287,15 +287,15 @@ Module Module1
                 For i = Val(reader("研末薬最低量")) To Val(reader("研末薬最高量")) + 0.4 Step 0.5
                     If i < 2.5 Then   ' Step 0.001で、表示しようとして2分の1等になる不具合が出るため、ループ内では0.01以下すべて＝Int(i*10000)/10000と表示してよい。
                         i = Int(i * 10) / 10
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i += 0.001
                     ElseIf i < 5 Then    ' Step 0.01で、表示しようとしたとき、0.1 0.2とはならず、0.09999999等になる不具合が出るため、ループ内では0.39以下すべて＝Int((i+0.041)*100)/100と表示してよい。
                         i = Int(i * 1) / 1
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int(i * 100) / 100
                     Else
                         i = Int(i * 10) / 10
-                        選択薬剤名.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
+                        投与量選択画面.ListBox研末の量.Items.Add(i)     'もし0.001刻みであれば、i<0.01にて、i = Int(i * 1000) / 1000  と表示してよい。
                         i = Int(i * 100) / 100
                     End If
                 Next
@@ -303,12 +303,12 @@ Module Module1
         End If
 
 
-        選択薬剤名.TextBox効能インデックス表示.Text = GF(reader("効能インデックス"))
-        選択薬剤名.TextBox症候インデックス.Text = GF(reader("症候インデックス"))
-        選択薬剤名.TextBox効能と応用.Text = GF(reader("効能と応用"))
-        選択薬剤名.TextBox臨床使用の要点.Text = GF(reader("臨床使用の要点"))
-        選択薬剤名.TextBox生薬使用の注意点.Text = GF(reader("注意"))
-        選択薬剤名.Label参考.Text = GF(reader("参考"))
+        投与量選択画面.TextBox効能インデックス表示.Text = GF(reader("効能インデックス"))
+        投与量選択画面.TextBox症候インデックス.Text = GF(reader("症候インデックス"))
+        投与量選択画面.TextBox効能と応用.Text = GF(reader("効能と応用"))
+        投与量選択画面.TextBox臨床使用の要点.Text = GF(reader("臨床使用の要点"))
+        投与量選択画面.TextBox生薬使用の注意点.Text = GF(reader("注意"))
+        投与量選択画面.Label参考.Text = GF(reader("参考"))
     End Sub
 
     ''' <summary>
