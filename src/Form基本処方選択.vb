@@ -335,13 +335,11 @@ Partial Public Class Form基本処方選択
 
     Private Sub DataGridView方剤候補リスト_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView方剤候補リスト.CellClick
 
-        Dim intCol As Integer
         Dim intRow As Integer
 
 
         ' Uses the current cell rather than e. A row of -1 means there is no current cell, and
         ' nothing is shown.
-        intCol = Me.DataGridView方剤候補リスト.CurrentCellAddress.X
         intRow = Me.DataGridView方剤候補リスト.CurrentCellAddress.Y
         If intRow < 0 Then
             Exit Sub

@@ -32,8 +32,6 @@ Public Class Form方剤構成の生薬選択
         'SQL文の設定()
         command = cn.CreateCommand()
 
-        Dim ii As Integer = 0
-
         ' Jet OLE DB binds "?" parameters by position, so the name "@kensaku" is ignored, and LIKE
         ' takes "%" as its wildcard here.
         command.CommandText = "SELECT ひらがな名前, 漢字名前 FROM 生薬マスタ WHERE ひらがな名前 LIKE ?"
@@ -80,8 +78,6 @@ Public Class Form方剤構成の生薬選択
 
         'SQL文の設定()
         command = cn.CreateCommand()
-
-        Dim ii As Integer = 0
 
         command.CommandText = "SELECT  漢字名前 FROM 生薬マスタ WHERE 漢字名前 LIKE ?"
         command.Parameters.AddWithValue("@kensaku", "%" & TextBox生薬漢字検索.Text & "%")

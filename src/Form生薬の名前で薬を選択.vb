@@ -136,9 +136,7 @@ Public Class Form生薬の名前で薬を選択
 
         clone表紙_漢方処方加減.Size = New Size(1137, 669)
 
-        Dim x As Integer
         Dim y As Integer
-        x = DataGridView候補生薬.CurrentCellAddress.X
         y = DataGridView候補生薬.CurrentCellAddress.Y
         ' Y is -1 when there is no current cell.
         If (y < 0) Then
@@ -147,7 +145,7 @@ Public Class Form生薬の名前で薬を選択
 
         Dim 生薬マスタNo As Integer
         ' Val gives 0 when the ID cell is empty or not numeric.
-        生薬マスタNo = CInt(Val(DataGridView候補生薬.Item(1, y).Value))
+        生薬マスタNo = Val(DataGridView候補生薬.Item(1, y).Value)
 
         Dim 重複投薬 As String
         重複投薬 = "無"

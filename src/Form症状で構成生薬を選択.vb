@@ -196,7 +196,6 @@ Public Class Form症状で構成生薬を選択
         ' row's index only because the caller clears the grid before this runs.
         Dim z As Integer
         While reader.Read()                                                                                     '《次のレコードがあればTrue》
-            Dim 漢字名前 As String = reader("漢字名前")
             Dim 保険名前 As String = GF(reader("保険名前"))
             ' The 保 and 自 passes split on whether 保険名前 is empty, so a row can land in only one of
             ' them.
@@ -220,7 +219,6 @@ Public Class Form症状で構成生薬を選択
                      & "INSTR(保険名前,'稀少') = 0 OR 保険名前 IS NULL"                     '除く
         reader = command.ExecuteReader()                                                                        '《Readerオブジェクトの生成》
         While reader.Read()                                                                                     '《次のレコードがあればTrue》
-            Dim 漢字名前 As String = reader("漢字名前")
             Dim 保険名前 As String = GF(reader("保険名前"))
             If 保険名前 = "" And (InStr(reader("症候インデックス"), Label選択された検索語.Text) > 0) Then     '保険：自
                 DataGridView検索結果のリスト.RowCount = DataGridView検索結果のリスト.RowCount + 1
@@ -245,7 +243,6 @@ Public Class Form症状で構成生薬を選択
         command.Parameters.AddWithValue("@症候", "%" & Label選択された検索語.Text & "%")
         reader = command.ExecuteReader()                                                                        '《Readerオブジェクトの生成》
         While reader.Read()                                                                                     '《次のレコードがあればTrue》
-            Dim 漢字名前 As String = reader("漢字名前")
             Dim 保険名前 As String
             If InStr(reader("症候インデックス"), Label選択された検索語.Text) > 0 Then
                 保険名前 = GF(reader("保険名前"))                     '保険：稀
@@ -267,9 +264,7 @@ Public Class Form症状で構成生薬を選択
     End Sub
     Private Sub DataGridView検索結果のリスト_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView検索結果のリスト.CellClick
         clone表紙_漢方処方加減.Size = New Size(1137, 669)
-        Dim x As Integer           '横の列index
         Dim select_index As Integer     '行index
-        x = DataGridView検索結果のリスト.CurrentCellAddress.X            ''選択されている生薬（群）の列index値を格納する変数、0始まり    
         select_index = DataGridView検索結果のリスト.CurrentCellAddress.Y    'CurrentCellの行index
         ' Y is -1 when there is no current cell, so there is nothing to add.
         If select_index < 0 Then

@@ -76,7 +76,6 @@ Public Class Form類似処方リスト
         Dim 今の処方に含まれない生薬 As String = 方剤を構成する生薬 + "　"
 
         一致しない生薬 = ""
-        I2 = 0
         ' ------------------ "薬価収載医薬品（漢方生薬）" ------------------------
         For I2 = 0 To clone表紙_漢方処方加減.DataGridView薬価収載薬品.RowCount - 2
             ' InStr matches substrings, so a herb counts as shared when its name appears anywhere
